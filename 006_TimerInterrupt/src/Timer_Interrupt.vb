@@ -21,7 +21,7 @@ Public Class Timer_Interrupt
 
         'Open board 0
         board = PCIe1532.OpenBoard(0)
-        If IsDBNull(board) Then
+        If board Is Nothing OrElse IsDBNull(board) Then
             MessageBox.Show("Error while opening board 0")
             Me.Close()
             Return
@@ -55,7 +55,9 @@ Public Class Timer_Interrupt
         My.Settings.Save()
 
         ' Reset interrupt routine
-        board.ResetBoardIntRoutine()
+        If board IsNot Nothing Then
+            board.ResetBoardIntRoutine()
+        End If
 
         Return
     End Sub
