@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports PCIe1532_NET
 
 ' Each test drives a sample's own form as its user would, on card 0 of the PCIe1532_NET stand-in.
@@ -45,7 +44,7 @@ Public Class SampleTests
             AddHandler closer.Tick, Sub()
                                         For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
                                             ' Mono's message box keeps its text in this field.
-                                            texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                            texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                                             box.Close()
                                         Next
                                     End Sub

@@ -4,7 +4,7 @@
 '   PCIE1532_BOARDS        how many cards the machine holds (1 when not set)
 '   PCIE1532_INPUTS        text file holding the 16 inputs as a number 0 to 65535 (inputs read 0 when not set)
 '   PCIE1532_OUTPUT_FAULT  fault of the outputs: 1 VCC, 2 CC, 3 both (none when not set)
-' Every call returns 0 on success, else an error code: 1 bad parameter, 2 counter or timer not
+' Every call returns 0 on success, else an error code: 1 bad parameter, 2 no such counter or timer
 ' started, 3 inputs file missing or not a number 0 to 65535.
 
 Public Class CounterEventArgs
