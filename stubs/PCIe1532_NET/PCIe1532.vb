@@ -159,12 +159,17 @@ Public Class PCIe1532
         If direction > 1 OrElse level > 2 Then Return 1
         counterDirection = direction
         counterReload = reloadValue
-        counterValue = If(direction = 0, reloadValue, 0UI)
+        counterValue = CounterStart()
         counterInterrupt = (interrupt = 1)
         counterTrigger = 0
         counterClear = 0
         counterStarted = True
         Return 0
+    End Function
+
+    ' Where the count starts: the reload value counting down, 0 counting up.
+    Private Function CounterStart() As UInteger
+        Return If(counterDirection = 0, counterReload, 0UI)
     End Function
 
     ' One count pulse; at 0 (down) or the reload value (up) the counter interrupts and starts again.
@@ -178,14 +183,14 @@ Public Class PCIe1532
             If counterValue < counterReload Then counterValue += 1UI
             If counterValue <> counterReload Then Return 0
         End If
-        counterValue = If(counterDirection = 0, counterReload, 0UI)
+        counterValue = CounterStart()
         If counterInterrupt AndAlso intRoutine Then RaiseEvent CounterEventReceived(Me, New CounterEventArgs)
         Return 0
     End Function
 
     Public Function ClearCounter() As Integer
         If Not counterStarted Then Return 2
-        counterValue = If(counterDirection = 0, counterReload, 0UI)
+        counterValue = CounterStart()
         counterClear = 1
         Return 0
     End Function
