@@ -198,6 +198,7 @@ Public Class SampleTests
                 Assert.Equal("Can't open board index 0", message)
             Next
             Assert.False(outputs.ButtonStart.Enabled)
+            Assert.False(outputs.CheckBoxOutputMemory.Enabled)
             Assert.False(inputs.ButtonStart.Enabled)
             Assert.False(output.CheckBoxOutputOnOff.Enabled)
         End Using

@@ -10,9 +10,10 @@ Public Class Form1
             LabelMessage.Text = "Can't open board index 0"
             LabelName.Text = "open_Board Error"
 
-            ' Start stays disabled, so the timer never runs without a board.
+            ' Start and the output memory box stay disabled, so nothing calls the card without a board.
             ButtonStart.Enabled = False
             ButtonStop.Enabled = False
+            CheckBoxOutputMemory.Enabled = False
             Timer1.Enabled = False
             Return
         End If

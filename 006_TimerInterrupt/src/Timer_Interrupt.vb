@@ -54,8 +54,12 @@ Public Class Timer_Interrupt
 
         My.Settings.Save()
 
-        ' Reset interrupt routine
+        ' Stop a running timer and the display timer, then reset interrupt routine
         If board IsNot Nothing Then
+            If stopButton.Enabled Then
+                displayTimer.Stop()
+                board.StopAndReleaseTimer(timerIndexComboBox.SelectedIndex)
+            End If
             board.ResetBoardIntRoutine()
         End If
 
