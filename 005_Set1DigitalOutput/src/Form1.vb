@@ -39,7 +39,7 @@ Public Class Form1
 
     Private Sub ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxOutput.SelectedIndexChanged
         Dim returnValue As Integer
-        Dim mask As UInteger
+        Dim output As UInteger
         Dim result As UInteger
 
         returnValue = PCIeBoard.Get16DigitalOutputsStatus(result)
@@ -51,9 +51,9 @@ Public Class Form1
             Return
         End If
 
-        mask = ComboBoxOutput.SelectedItem
+        output = ComboBoxOutput.SelectedItem
         ' The status word has one bit per output; output 3 tests 1 << 3 = 8.
-        If ((result And (1 << mask)) <> 0) Then
+        If ((result And (1 << output)) <> 0) Then
             ' Changing Checked raises CheckedChanged, so syncing the box can also send a command
             ' to the card.
             CheckBoxOutputOnOff.Checked = True
@@ -64,11 +64,11 @@ Public Class Form1
 
     Private Sub CheckBoxOutputOnOff_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOutputOnOff.CheckedChanged
         Dim returnValue As Integer
-        Dim mask As Byte
+        Dim output As Byte
 
-        mask = ComboBoxOutput.SelectedItem
+        output = ComboBoxOutput.SelectedItem
         If (CheckBoxOutputOnOff.Checked) Then
-            returnValue = PCIeBoard.Set1DigitalOutputOn(mask)
+            returnValue = PCIeBoard.Set1DigitalOutputOn(output)
             If (returnValue) Then
                 LabelCode.Text = returnValue.ToString
                 LabelMessage.Text = ("Can't set the digital output on")
@@ -77,7 +77,7 @@ Public Class Form1
         Else
             ' With output memory unchecked, unchecking sends nothing to the card.
             If (CheckBoxOutputMemory.Checked) Then
-                returnValue = PCIeBoard.Set1DigitalOutputOff(mask)
+                returnValue = PCIeBoard.Set1DigitalOutputOff(output)
                 If (returnValue) Then
                     LabelCode.Text = returnValue.ToString
                     LabelMessage.Text = ("Can't set the digital output off")
