@@ -7,7 +7,6 @@ Public Class Timer_Interrupt
 
     Private Sub board_TimerEventReceived(ByVal sender As Object, ByVal args As TimerEventArgs)
         interruptCounter = interruptCounter + 1
-        Return
     End Sub
 
     'Allows to initialize the GUI and the board
@@ -49,7 +48,7 @@ Public Class Timer_Interrupt
             My.Settings.reloadValue = Convert.ToInt32(reloadValueTextBox.Text)
         Catch ex As Exception
             ' Unparsable text is saved as 1000, the same fallback Start uses.
-            My.Settings.reloadValue = (1000)
+            My.Settings.reloadValue = 1000
         End Try
 
         My.Settings.Save()
@@ -62,8 +61,6 @@ Public Class Timer_Interrupt
             End If
             board.ResetBoardIntRoutine()
         End If
-
-        Return
     End Sub
 
     'Starts timer and event timer
@@ -101,7 +98,7 @@ Public Class Timer_Interrupt
         End If
 
         'Init the timer to perform an action every 0 - 4095 us
-        result = board.InitAndStartTimer(selectedTimerIndex, selectedTimeBase, selectedReloadValue, CByte(1))
+        result = board.InitAndStartTimer(selectedTimerIndex, selectedTimeBase, selectedReloadValue, 1)
         If result <> 0 Then
             MessageBox.Show("Error while starting timer : " + result.ToString)
             Return
@@ -152,7 +149,6 @@ Public Class Timer_Interrupt
         selectedTimerIndex = timerIndexComboBox.SelectedIndex
         ' Cleared so a failed read displays 0.
         timerValue = 0
-        result = 0
 
         'Display the event communication counter
         interruptCounterValueLabel.Text = interruptCounter.ToString()
